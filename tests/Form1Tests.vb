@@ -1,0 +1,137 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' Drives Form1 through its controls, as a user does. MsgBox is modal: Click closes any window it
+''' opens and returns its message.
+''' </summary>
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private Shared ReadOnly Fields As String() = {"tbSpd", "tbAgl", "tbCtr", "tbPss", "tbHea", "tbSht", "tbThk", "cbPositions"}
+    Private Shared ReadOnly Opening As String() = {"Sp", "Ag", "Cn", "Ps", "He", "Sh", "Th", "Select Position"}
+    Private Shared ReadOnly Results As String() = Enumerable.Range(1, 8).Select(Function(i) "Label" & i).ToArray()
+    ' Powers of two, so each sum shows which three fields it added.
+    Private Shared ReadOnly Powers As String() = {"1", "2", "4", "8", "16", "32", "64"}
+    Private Const Unfilled As String = "You haven't filled out all the player stats..."
+
+    Private ReadOnly window As New WindowsApplication1.Form1()
+
+    Public Sub New()
+        window.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        window.Dispose()
+    End Sub
+
+    Private Function Find(ByVal name As String) As Control
+        Return window.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Function Texts(ByVal shown As Form, ByVal names As String()) As String()
+        Return names.Select(Function(name) shown.Controls.Find(name, True)(0).Text).ToArray()
+    End Function
+
+    ''' <summary>Picks the position from the list and types Powers into the seven attributes.</summary>
+    Private Sub Fill(ByVal position As String)
+        DirectCast(Find("cbPositions"), ComboBox).SelectedItem = position
+        For i = 0 To 6
+            Find(Fields(i)).Text = Powers(i)
+        Next
+    End Sub
+
+    ''' <summary>Clicks a button; returns what a message box said, or "" when none opened.</summary>
+    Private Function Click(ByVal button As String) As String
+        Dim said = ""
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms
+                    If open IsNot window Then
+                        ' Mono's message box keeps its text in this field.
+                        said = CStr(open.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(open))
+                        open.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        closer.Start()
+        DirectCast(Find(button), Button).PerformClick()
+        closer.Dispose()
+        Return said
+    End Function
+
+    <Fact>
+    Public Sub ProgramOpensFormWithBlankResultsAndPlaceholders()
+        Dim shown As Form = Nothing, labels As String() = Nothing, boxes As String() = Nothing
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick,
+            Sub()
+                shown = Application.OpenForms.OfType(Of WindowsApplication1.Form1)().FirstOrDefault(Function(f) f IsNot window)
+                If shown Is Nothing Then Return
+                closer.Stop()
+                labels = Texts(shown, Results)
+                boxes = Texts(shown, Fields)
+                shown.Close()
+            End Sub
+        closer.Start()
+        GetType(WindowsApplication1.Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+        closer.Dispose()
+
+        Assert.Equal("Positional Rater", shown.Text)
+        Assert.All(labels, Sub(text) Assert.Equal("", text))
+        Assert.Equal(Opening, boxes)
+    End Sub
+
+    <Fact>
+    Public Sub EachFieldTakesTwoDigitsAndBackspaceOnly()
+        Dim wndProc = GetType(TextBox).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each name In Fields.Take(7)
+            Dim field = DirectCast(Find(name), TextBox)
+            field.SelectAll()
+            For Each key In "a7-" & ChrW(8) & "58.9"
+                ' A typed key reaches the field as WM_CHAR.
+                wndProc.Invoke(field, {Message.Create(field.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+            Next
+            Assert.Equal("58", field.Text)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData("Defender", "FB: 7", "CB: 56", "SW: 74", "", "", "", "", "")>
+    <InlineData("D/M", "FB: 7", "CB: 56", "SW: 74", "", "L/RM: 7", "MG: 76", "AM: 50", "MD: 41")>
+    <InlineData("Midfielder", "L/RM: 7", "MG: 76", "AM: 50", "MD: 41", "", "", "", "")>
+    <InlineData("M/A", "L/RM: 7", "MG: 76", "AM: 50", "MD: 41", "ST: 97", "CF: 50", "TM: 76", "WG: 11")>
+    <InlineData("Attacker", "ST: 97", "CF: 50", "TM: 76", "WG: 11", "", "", "", "")>
+    Public Sub StartShowsThePositionsRatings(ByVal position As String, ByVal ParamArray expected As String())
+        Fill(position)
+        Assert.Equal("", Click("butStart"))
+        Assert.Equal(expected, Texts(window, Results))
+    End Sub
+
+    <Theory>
+    <InlineData("Select Position", "64", "Select a position")>
+    <InlineData("Attacker", "Th", Unfilled)>
+    <InlineData("Attacker", "", Unfilled)>
+    <InlineData("Attacker", "6x", Unfilled)>
+    Public Sub StartRefusesWithoutPositionOrNumbers(ByVal position As String, ByVal thk As String, ByVal message As String)
+        Fill("M/A")
+        Click("butStart")
+        Dim rated = Texts(window, Results)
+        Find("cbPositions").Text = position
+        Find("tbThk").Text = thk
+        Assert.Equal(message, Click("butStart"))
+        Assert.Equal(rated, Texts(window, Results))
+    End Sub
+
+    <Fact>
+    Public Sub SecondRatingClearsTheFirstOnesLabels()
+        Fill("M/A")
+        Click("butStart")
+        Fill("Attacker")
+        Click("butStart")
+        Assert.Equal({"ST: 97", "CF: 50", "TM: 76", "WG: 11", "", "", "", ""}, Texts(window, Results))
+    End Sub
+End Class
