@@ -170,4 +170,13 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbThk.KeyPress
         End Select
 
     End Sub
+
+    ''' <summary>
+    ''' Returns the form to the state it opens in, with "Select Position" back in the combo so that
+    ''' Start refuses again until a position is chosen.
+    ''' </summary>
+    Private Sub butReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butReset.Click
+        Form1_Load(sender, e)
+        cbPositions.Text = "Select Position"
+    End Sub
 End Class

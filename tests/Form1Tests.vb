@@ -134,4 +134,14 @@ Public Class Form1Tests
         Click("butStart")
         Assert.Equal({"ST: 97", "CF: 50", "TM: 76", "WG: 11", "", "", "", ""}, Texts(window, Results))
     End Sub
+
+    <Fact>
+    Public Sub ResetReturnsTheFormToItsOpeningState()
+        Fill("M/A")
+        Click("butStart")
+        Click("butReset")
+        Assert.All(Texts(window, Results), Sub(text) Assert.Equal("", text))
+        Assert.Equal(Opening, Texts(window, Fields))
+        Assert.Equal("Select a position", Click("butStart"))
+    End Sub
 End Class
