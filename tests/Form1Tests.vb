@@ -42,45 +42,45 @@ Public Class Form1Tests
         Next
     End Sub
 
-    ''' <summary>Clicks a button; returns what a message box said, or "" when none opened.</summary>
-    Private Function Click(ByVal button As String) As String
-        Dim said = ""
+    ''' <summary>
+    ''' Runs action. The first form other than window that opens meanwhile is handed to look, then
+    ''' closed, so a modal one does not hang the test.
+    ''' </summary>
+    Private Sub CloseWhatOpens(ByVal action As Action, ByVal look As Action(Of Form))
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick,
             Sub()
-                For Each open As Form In Application.OpenForms
-                    If open IsNot window Then
-                        ' Mono's message box keeps its text in this field.
-                        said = CStr(open.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(open))
-                        open.Close()
-                        Exit For
-                    End If
-                Next
+                Dim opened = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f IsNot window)
+                If opened Is Nothing Then Return
+                closer.Stop()
+                look(opened)
+                opened.Close()
             End Sub
         closer.Start()
-        DirectCast(Find(button), Button).PerformClick()
+        action()
         closer.Dispose()
+    End Sub
+
+    ''' <summary>Clicks a button; returns what a message box said, or "" when none opened.</summary>
+    Private Function Click(ByVal button As String) As String
+        Dim said = ""
+        ' Mono's message box keeps its text in the field msgbox_text.
+        CloseWhatOpens(Sub() DirectCast(Find(button), Button).PerformClick(),
+                       Sub(box) said = CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
         Return said
     End Function
 
     <Fact>
     Public Sub ProgramOpensFormWithBlankResultsAndPlaceholders()
-        Dim shown As Form = Nothing, labels As String() = Nothing, boxes As String() = Nothing
-        Dim closer As New Timer With {.Interval = 50}
-        AddHandler closer.Tick,
-            Sub()
-                shown = Application.OpenForms.OfType(Of WindowsApplication1.Form1)().FirstOrDefault(Function(f) f IsNot window)
-                If shown Is Nothing Then Return
-                closer.Stop()
-                labels = Texts(shown, Results)
-                boxes = Texts(shown, Fields)
-                shown.Close()
-            End Sub
-        closer.Start()
-        GetType(WindowsApplication1.Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
-        closer.Dispose()
+        Dim title = "", labels As String() = Nothing, boxes As String() = Nothing
+        CloseWhatOpens(Sub() GetType(WindowsApplication1.Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}),
+                       Sub(shown)
+                           title = shown.Text
+                           labels = Texts(shown, Results)
+                           boxes = Texts(shown, Fields)
+                       End Sub)
 
-        Assert.Equal("Positional Rater", shown.Text)
+        Assert.Equal("Positional Rater", title)
         Assert.All(labels, Sub(text) Assert.Equal("", text))
         Assert.Equal(Opening, boxes)
     End Sub
